@@ -9,6 +9,8 @@ Imports System.Xml.Serialization
 Partial Public Class AllegroWebApiService
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     
+    Private useDefaultCredentialsSetExplicitly As Boolean
+    
     Public Sub New()
         MyBase.New
         ' The address comes from application settings, so it can change without a rebuild.

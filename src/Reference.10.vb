@@ -9,6 +9,9 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyWatchItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyWatchItemsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -61,6 +64,9 @@ Partial Public Class doGetMyWatchItemsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyWatchedItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyWatchedItemsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -97,6 +103,9 @@ Partial Public Class doGetMyWatchedItemsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyWonItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyWonItemsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -131,6 +140,9 @@ Partial Public Class doGetMyWonItemsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetPaymentDataCompletedEventHandler(ByVal sender As Object, ByVal e As doGetPaymentDataCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -160,6 +172,9 @@ Partial Public Class doGetPaymentDataCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetPaymentMethodsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetPaymentMethodsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -183,6 +198,9 @@ Partial Public Class doGetPaymentMethodsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetPostBuyDataCompletedEventHandler(ByVal sender As Object, ByVal e As doGetPostBuyDataCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -204,6 +222,9 @@ Partial Public Class doGetPostBuyDataCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetPostBuyFormsDataForBuyersCompletedEventHandler(ByVal sender As Object, ByVal e As doGetPostBuyFormsDataForBuyersCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -230,6 +251,9 @@ Partial Public Class doGetPostBuyFormsDataForBuyersCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetPostBuyFormsDataForSellersCompletedEventHandler(ByVal sender As Object, ByVal e As doGetPostBuyFormsDataForSellersCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -255,6 +279,9 @@ Partial Public Class doGetPostBuyFormsDataForSellersCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetPostBuyItemInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetPostBuyItemInfoCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -277,6 +304,9 @@ Partial Public Class doGetPostBuyItemInfoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetRefundFormsStatusesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetRefundFormsStatusesCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -301,6 +331,9 @@ Partial Public Class doGetRefundFormsStatusesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetRefundReasonsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetRefundReasonsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -322,6 +355,9 @@ Partial Public Class doGetRefundReasonsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetRefundTransactionsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetRefundTransactionsCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -358,6 +394,9 @@ Partial Public Class doGetRefundTransactionsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetRelatedItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetRelatedItemsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -382,6 +421,9 @@ Partial Public Class doGetRelatedItemsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSellFormAttribsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSellFormAttribsCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -426,6 +468,9 @@ Partial Public Class doGetSellFormAttribsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSellFormFieldsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSellFormFieldsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -468,6 +513,9 @@ Partial Public Class doGetSellFormFieldsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSellFormFieldsExtCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSellFormFieldsExtCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -504,6 +552,9 @@ Partial Public Class doGetSellFormFieldsExtCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSellFormFieldsExtLimitCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSellFormFieldsExtLimitCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -552,6 +603,9 @@ Partial Public Class doGetSellFormFieldsExtLimitCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSellFormFieldsForCategoryCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSellFormFieldsForCategoryCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -573,6 +627,9 @@ Partial Public Class doGetSellFormFieldsForCategoryCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSellFormFieldsLimitCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSellFormFieldsLimitCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -624,6 +681,9 @@ Partial Public Class doGetSellFormFieldsLimitCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSellRatingReasonsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSellRatingReasonsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -645,6 +705,9 @@ Partial Public Class doGetSellRatingReasonsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetServiceInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetServiceInfoCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -668,6 +731,9 @@ Partial Public Class doGetServiceInfoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetServiceInfoCategoriesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetServiceInfoCategoriesCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -689,6 +755,9 @@ Partial Public Class doGetServiceInfoCategoriesCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetServiceTemplatesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetServiceTemplatesCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -712,6 +781,9 @@ Partial Public Class doGetServiceTemplatesCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSessionHandleForWidgetCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSessionHandleForWidgetCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -748,6 +820,9 @@ Partial Public Class doGetSessionHandleForWidgetCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetShipmentDataCompletedEventHandler(ByVal sender As Object, ByVal e As doGetShipmentDataCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -780,6 +855,9 @@ Partial Public Class doGetShipmentDataCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetShipmentDataForRelatedItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetShipmentDataForRelatedItemsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -801,6 +879,9 @@ Partial Public Class doGetShipmentDataForRelatedItemsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetShipmentPriceTypesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetShipmentPriceTypesCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -824,6 +905,9 @@ Partial Public Class doGetShipmentPriceTypesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetShopCatsDataCompletedEventHandler(ByVal sender As Object, ByVal e As doGetShopCatsDataCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -845,6 +929,9 @@ Partial Public Class doGetShopCatsDataCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSiteJournalCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSiteJournalCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -868,6 +955,9 @@ Partial Public Class doGetSiteJournalCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSiteJournalDealsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSiteJournalDealsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -889,6 +979,9 @@ Partial Public Class doGetSiteJournalDealsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSiteJournalDealsInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSiteJournalDealsInfoCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -912,6 +1005,9 @@ Partial Public Class doGetSiteJournalDealsInfoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSiteJournalInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSiteJournalInfoCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -933,6 +1029,9 @@ Partial Public Class doGetSiteJournalInfoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSitesFlagInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSitesFlagInfoCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -974,6 +1073,9 @@ Partial Public Class doGetSitesFlagInfoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSitesInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSitesInfoCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1013,6 +1115,9 @@ Partial Public Class doGetSitesInfoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSpecialItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSpecialItemsCompletedEventArgs)
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1034,6 +1139,9 @@ Partial Public Class doGetSpecialItemsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetStatesInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetStatesInfoCompletedEventArgs)
 
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _

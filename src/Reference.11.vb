@@ -4,6 +4,10 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetSystemTimeCompletedEventHandler(ByVal sender As Object, ByVal e As doGetSystemTimeCompletedEventArgs)
+
 ''' <summary>
 ''' Holds the outcome of one asynchronous call, read through Result. Every getter checks the
 ''' call's error and cancel state before it touches the stored array. The classes below repeat
@@ -47,6 +51,10 @@ Public Class doGetSystemTimeCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetTransactionsIDsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetTransactionsIDsCompletedEventArgs)
+
 ''' <summary>
 ''' Same layout as above, with an array in slot 0.
 ''' </summary>
@@ -76,6 +84,10 @@ Public Class doGetTransactionsIDsCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetUserIDCompletedEventHandler(ByVal sender As Object, ByVal e As doGetUserIDCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -100,6 +112,10 @@ Public Class doGetUserIDCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetUserItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetUserItemsCompletedEventArgs)
 
 ''' <summary>
 ''' Two values from one response, with the items in slot 0 and the count in slot 1.
@@ -138,6 +154,10 @@ Public Class doGetUserItemsCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetUserLicenceDateCompletedEventHandler(ByVal sender As Object, ByVal e As doGetUserLicenceDateCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -162,6 +182,10 @@ Public Class doGetUserLicenceDateCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetUserLoginCompletedEventHandler(ByVal sender As Object, ByVal e As doGetUserLoginCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -188,6 +212,10 @@ Public Class doGetUserLoginCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetWaitingFeedbacksCompletedEventHandler(ByVal sender As Object, ByVal e As doGetWaitingFeedbacksCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -209,6 +237,10 @@ Public Class doGetWaitingFeedbacksCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetWaitingFeedbacksCountCompletedEventHandler(ByVal sender As Object, ByVal e As doGetWaitingFeedbacksCountCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -229,6 +261,10 @@ Public Class doGetWaitingFeedbacksCountCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doInternalIStoreChangeCompletedEventHandler(ByVal sender As Object, ByVal e As doInternalIStoreChangeCompletedEventArgs)
 
 ''' <summary>
 ''' Single Integer result. The cast rules and the error check match
@@ -255,6 +291,10 @@ Public Class doInternalIStoreChangeCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doInternalSendMessageCompletedEventHandler(ByVal sender As Object, ByVal e As doInternalSendMessageCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -275,6 +315,10 @@ Public Class doInternalSendMessageCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doLoginCompletedEventHandler(ByVal sender As Object, ByVal e As doLoginCompletedEventArgs)
 
 ''' <summary>
 ''' Three values from one response: slot 0 is Result, slot 1 is userid and slot 2 is servertime.
@@ -323,6 +367,10 @@ Public Class doLoginCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doLoginEncCompletedEventHandler(ByVal sender As Object, ByVal e As doLoginEncCompletedEventArgs)
+
 ''' <summary>
 ''' Same slot layout as doLoginCompletedEventArgs. Keep the two in step when either changes.
 ''' </summary>
@@ -361,6 +409,10 @@ Public Class doLoginEncCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMakeDiscountCompletedEventHandler(ByVal sender As Object, ByVal e As doMakeDiscountCompletedEventArgs)
+
 ''' <summary>
 ''' Single result, under the same conversion rules as doGetUserLicenceDateCompletedEventArgs.
 ''' </summary>
@@ -384,6 +436,10 @@ Public Class doMakeDiscountCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMakeDiscountByCouponCompletedEventHandler(ByVal sender As Object, ByVal e As doMakeDiscountByCouponCompletedEventArgs)
 
 ''' <summary>
 ''' One structure in slot 0. Whether an empty slot yields Nothing depends on how
@@ -410,6 +466,10 @@ Public Class doMakeDiscountByCouponCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMyAccount2CompletedEventHandler(ByVal sender As Object, ByVal e As doMyAccount2CompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -431,6 +491,10 @@ Public Class doMyAccount2CompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMyAccountItemsCountCompletedEventHandler(ByVal sender As Object, ByVal e As doMyAccountItemsCountCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -451,6 +515,10 @@ Public Class doMyAccountItemsCountCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMyBillingCompletedEventHandler(ByVal sender As Object, ByVal e As doMyBillingCompletedEventArgs)
 
 ''' <summary>
 ''' The billing result arrives as one String in slot 0. An empty slot gives Nothing.
@@ -475,6 +543,10 @@ Public Class doMyBillingCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMyBillingItemCompletedEventHandler(ByVal sender As Object, ByVal e As doMyBillingItemCompletedEventArgs)
 
 ''' <summary>
 ''' Two arrays of the same type, in slot 0 and slot 1.
@@ -511,6 +583,10 @@ Public Class doMyBillingItemCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMyContactCompletedEventHandler(ByVal sender As Object, ByVal e As doMyContactCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -531,6 +607,10 @@ Public Class doMyContactCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMyFeedback2CompletedEventHandler(ByVal sender As Object, ByVal e As doMyFeedback2CompletedEventArgs)
 
 ''' <summary>
 ''' Result type matches doMyFeedback2LimitCompletedEventArgs, so one handler can serve both
@@ -557,6 +637,10 @@ Public Class doMyFeedback2CompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doMyFeedback2LimitCompletedEventHandler(ByVal sender As Object, ByVal e As doMyFeedback2LimitCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -577,6 +661,10 @@ Public Class doMyFeedback2LimitCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doNewAuctionExtCompletedEventHandler(ByVal sender As Object, ByVal e As doNewAuctionExtCompletedEventArgs)
 
 ''' <summary>
 ''' Three values of different types: Long in slot 0, String in slot 1 and Integer in slot 2. A
@@ -619,6 +707,10 @@ Public Class doNewAuctionExtCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doQueryAllSysStatusCompletedEventHandler(ByVal sender As Object, ByVal e As doQueryAllSysStatusCompletedEventArgs)
+
 ''' <summary>
 ''' Array result. An empty slot gives Nothing, not an empty array.
 ''' </summary>
@@ -642,6 +734,10 @@ Public Class doQueryAllSysStatusCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doQuerySysStatusCompletedEventHandler(ByVal sender As Object, ByVal e As doQuerySysStatusCompletedEventArgs)
 
 ''' <summary>
 ''' Two values, a String in slot 0 and verkey as a Long in slot 1.
@@ -675,6 +771,10 @@ Public Class doQuerySysStatusCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doRemoveFromBlackListCompletedEventHandler(ByVal sender As Object, ByVal e As doRemoveFromBlackListCompletedEventArgs)
+
 ''' <summary>
 ''' Array result in slot 0. Check for Nothing before looping.
 ''' </summary>
@@ -698,6 +798,10 @@ Public Class doRemoveFromBlackListCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doRemoveFromWatchListCompletedEventHandler(ByVal sender As Object, ByVal e As doRemoveFromWatchListCompletedEventArgs)
 
 ''' <summary>
 ''' Array result in slot 0. Check for Nothing before looping.
@@ -723,6 +827,10 @@ Public Class doRemoveFromWatchListCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doRemoveItemTemplatesCompletedEventHandler(ByVal sender As Object, ByVal e As doRemoveItemTemplatesCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -743,6 +851,10 @@ Public Class doRemoveItemTemplatesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doRequestCancelBidCompletedEventHandler(ByVal sender As Object, ByVal e As doRequestCancelBidCompletedEventArgs)
 
 ''' <summary>
 ''' Integer result. An empty slot reads as 0.
@@ -768,6 +880,10 @@ Public Class doRequestCancelBidCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doRequestPayoutCompletedEventHandler(ByVal sender As Object, ByVal e As doRequestPayoutCompletedEventArgs)
+
 ''' <summary>
 ''' One structure in slot 0, taken by a plain cast.
 ''' </summary>
@@ -792,6 +908,10 @@ Public Class doRequestPayoutCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doRequestSurchargeCompletedEventHandler(ByVal sender As Object, ByVal e As doRequestSurchargeCompletedEventArgs)
+
 ''' <summary>
 ''' Integer result. An empty slot reads as 0.
 ''' </summary>
@@ -815,6 +935,10 @@ Public Class doRequestSurchargeCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSearchCompletedEventHandler(ByVal sender As Object, ByVal e As doSearchCompletedEventArgs)
 
 ''' <summary>
 ''' Five values from one response, with slots 0 to 4 in the order of the getters below.
@@ -883,6 +1007,10 @@ Public Class doSearchCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSellSomeAgainCompletedEventHandler(ByVal sender As Object, ByVal e As doSellSomeAgainCompletedEventArgs)
+
 ''' <summary>
 ''' Three arrays of different element types in slots 0, 1 and 2.
 ''' </summary>
@@ -927,6 +1055,10 @@ Public Class doSellSomeAgainCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSellSomeAgainInShopCompletedEventHandler(ByVal sender As Object, ByVal e As doSellSomeAgainInShopCompletedEventArgs)
+
 ''' <summary>
 ''' Same slot layout as doSellSomeAgainCompletedEventArgs. Keep the two in step when either
 ''' changes.
@@ -966,6 +1098,10 @@ Public Class doSellSomeAgainInShopCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSendEmailToUserCompletedEventHandler(ByVal sender As Object, ByVal e As doSendEmailToUserCompletedEventArgs)
+
 ''' <summary>
 ''' A String in slot 0 and a Long in slot 1.
 ''' </summary>
@@ -998,6 +1134,10 @@ Public Class doSendEmailToUserCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSendPostBuyFormCompletedEventHandler(ByVal sender As Object, ByVal e As doSendPostBuyFormCompletedEventArgs)
+
 ''' <summary>
 ''' One structure in slot 0, taken by a plain cast.
 ''' </summary>
@@ -1021,6 +1161,10 @@ Public Class doSendPostBuyFormCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSendRefundFormsCompletedEventHandler(ByVal sender As Object, ByVal e As doSendRefundFormsCompletedEventArgs)
 
 ''' <summary>
 ''' Array result in slot 0. Check for Nothing before looping.
@@ -1046,6 +1190,10 @@ Public Class doSendRefundFormsCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSendReminderMessagesCompletedEventHandler(ByVal sender As Object, ByVal e As doSendReminderMessagesCompletedEventArgs)
+
 ''' <summary>
 ''' Array result in slot 0. Check for Nothing before looping.
 ''' </summary>
@@ -1070,6 +1218,10 @@ Public Class doSendReminderMessagesCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSetShipmentPriceTypeCompletedEventHandler(ByVal sender As Object, ByVal e As doSetShipmentPriceTypeCompletedEventArgs)
+
 ''' <summary>
 ''' Integer result. An empty slot reads as 0 rather than throwing.
 ''' </summary>
@@ -1092,6 +1244,480 @@ Public Class doSetShipmentPriceTypeCompletedEventArgs
             ' This cast runs only after the error check. On a failed or cancelled call, Result
             ' throws instead of returning 0.
             Return CType(Me.results(0),Integer)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doSetUserLicenceDateCompletedEventHandler(ByVal sender As Object, ByVal e As doSetUserLicenceDateCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class doSetUserLicenceDateCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Integer)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doShowCatCompletedEventHandler(ByVal sender As Object, ByVal e As doShowCatCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class doShowCatCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As InfoCatList()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),InfoCatList())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property catchildarray() As InfoCatList()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),InfoCatList())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property catsisterarray() As InfoCatList()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(2),InfoCatList())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property catitemscount() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(3),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property catitemscountfeatured() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(4),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property catitemsarray() As SearchResponseType()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(5),SearchResponseType())
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doShowItemInfoExtCompletedEventHandler(ByVal sender As Object, ByVal e As doShowItemInfoExtCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class doShowItemInfoExtCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As ItemInfoExt
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),ItemInfoExt)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itemcatpath() As ItemCatList()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),ItemCatList())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itemimglist() As ItemImageList()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(2),ItemImageList())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itemattriblist() As AttribStruct()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(3),AttribStruct())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itempostageoptions() As PostageStruct()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(4),PostageStruct())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itempaymentoptions() As ItemPaymentOptions
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(5),ItemPaymentOptions)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itemcompanyinfo() As CompanyInfoStruct
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(6),CompanyInfoStruct)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itemproductinfo() As ProductStruct
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(7),ProductStruct)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doShowUserCompletedEventHandler(ByVal sender As Object, ByVal e As doShowUserCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class doShowUserCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userid() As Long
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),Long)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userlogin() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(2),String)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property usercreatedate() As Long
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(3),Long)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userlogindate() As Long
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(4),Long)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userrating() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(5),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userisnewuser() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(6),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property usernotactivated() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(7),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userclosed() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(8),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userblocked() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(9),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userterminated() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(10),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userhaspage() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(11),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userissseller() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(12),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property useriseco() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(13),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userpositivefeedback() As ShowUserFeedbacks
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(14),ShowUserFeedbacks)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property usernegativefeedback() As ShowUserFeedbacks
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(15),ShowUserFeedbacks)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userneutralfeedback() As ShowUserFeedbacks
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(16),ShowUserFeedbacks)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userjuniorstatus() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(17),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userhasshop() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(18),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property usercompanyicon() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(19),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property usersellratingcount() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(20),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property usersellratingaverage() As SellRatingAverageStruct()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(21),SellRatingAverageStruct())
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userisallegrostandard() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(22),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userisb2cseller() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(23),Integer)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doShowUserPageCompletedEventHandler(ByVal sender As Object, ByVal e As doShowUserPageCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class doShowUserPageCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userpagepharmacypermit() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),String)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property userpagealcoholpermit() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(2),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doVerifyItemCompletedEventHandler(ByVal sender As Object, ByVal e As doVerifyItemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class doVerifyItemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As Long
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Long)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itemlisted() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),Integer)
+        End Get
+    End Property
+    
+    '''<remarks/>
+    Public ReadOnly Property itemstartingtime() As Long
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(2),Long)
         End Get
     End Property
 End Class

@@ -714,6 +714,9 @@ Public Class PostBuyFormPackageInfoStruct
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doAddDescToItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doAddDescToItemsCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for the asynchronous doAddDescToItems call. Its three values arrive in one
 ''' Object array, and each property reads a fixed index.
@@ -767,6 +770,9 @@ Public Class doAddDescToItemsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doAddPackageInfoToPostBuyFormCompletedEventHandler(ByVal sender As Object, ByVal e As doAddPackageInfoToPostBuyFormCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -788,6 +794,9 @@ Public Class doAddPackageInfoToPostBuyFormCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doAddToBlackListCompletedEventHandler(ByVal sender As Object, ByVal e As doAddToBlackListCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -812,6 +821,9 @@ Public Class doAddToBlackListCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doAddToWatchListCompletedEventHandler(ByVal sender As Object, ByVal e As doAddToWatchListCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -834,6 +846,9 @@ Public Class doAddToWatchListCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doBidItemCompletedEventHandler(ByVal sender As Object, ByVal e As doBidItemCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -855,6 +870,9 @@ Public Class doBidItemCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCancelBidItemCompletedEventHandler(ByVal sender As Object, ByVal e As doCancelBidItemCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -898,6 +916,9 @@ Public Class doCancelBidItemCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCancelRefundFormsCompletedEventHandler(ByVal sender As Object, ByVal e As doCancelRefundFormsCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -920,6 +941,9 @@ Public Class doCancelRefundFormsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCancelRefundWarningsCompletedEventHandler(ByVal sender As Object, ByVal e As doCancelRefundWarningsCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -944,6 +968,9 @@ Public Class doCancelRefundWarningsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCancelTransactionCompletedEventHandler(ByVal sender As Object, ByVal e As doCancelTransactionCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -966,6 +993,9 @@ Public Class doCancelTransactionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doChangeItemFieldsCompletedEventHandler(ByVal sender As Object, ByVal e As doChangeItemFieldsCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -987,6 +1017,9 @@ Public Class doChangeItemFieldsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doChangePriceItemCompletedEventHandler(ByVal sender As Object, ByVal e As doChangePriceItemCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1017,6 +1050,9 @@ Public Class doChangePriceItemCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doChangeQuantityItemCompletedEventHandler(ByVal sender As Object, ByVal e As doChangeQuantityItemCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1064,6 +1100,9 @@ Public Class doChangeQuantityItemCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCheckExternalKeyCompletedEventHandler(ByVal sender As Object, ByVal e As doCheckExternalKeyCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1086,6 +1125,9 @@ Public Class doCheckExternalKeyCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCheckItemDescriptionCompletedEventHandler(ByVal sender As Object, ByVal e As doCheckItemDescriptionCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1107,6 +1149,9 @@ Public Class doCheckItemDescriptionCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCheckNewAuctionExtCompletedEventHandler(ByVal sender As Object, ByVal e As doCheckNewAuctionExtCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1147,6 +1192,9 @@ Public Class doCheckNewAuctionExtCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doCreateItemTemplateCompletedEventHandler(ByVal sender As Object, ByVal e As doCreateItemTemplateCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1169,6 +1217,9 @@ Public Class doCreateItemTemplateCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doFeedbackCompletedEventHandler(ByVal sender As Object, ByVal e As doFeedbackCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1190,6 +1241,9 @@ Public Class doFeedbackCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doFeedbackManyCompletedEventHandler(ByVal sender As Object, ByVal e As doFeedbackManyCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _

@@ -5,6 +5,10 @@ Imports System.Xml.Serialization
 
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doFinishItemCompletedEventHandler(ByVal sender As Object, ByVal e As doFinishItemCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -46,6 +50,10 @@ Public Class doFinishItemCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doFinishItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doFinishItemsCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -92,6 +100,10 @@ Public Class doFinishItemsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetAdminUserLicenceDateCompletedEventHandler(ByVal sender As Object, ByVal e As doGetAdminUserLicenceDateCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -115,6 +127,10 @@ Public Class doGetAdminUserLicenceDateCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetBidItem2CompletedEventHandler(ByVal sender As Object, ByVal e As doGetBidItem2CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -141,6 +157,10 @@ Public Class doGetBidItem2CompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetBlackListUsersCompletedEventHandler(ByVal sender As Object, ByVal e As doGetBlackListUsersCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -164,6 +184,10 @@ Public Class doGetBlackListUsersCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetCategoryPathCompletedEventHandler(ByVal sender As Object, ByVal e As doGetCategoryPathCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -185,6 +209,10 @@ Public Class doGetCategoryPathCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetCatsDataCompletedEventHandler(ByVal sender As Object, ByVal e As doGetCatsDataCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -233,6 +261,10 @@ Public Class doGetCatsDataCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetCatsDataCountCompletedEventHandler(ByVal sender As Object, ByVal e As doGetCatsDataCountCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -279,6 +311,10 @@ Public Class doGetCatsDataCountCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetCatsDataLimitCompletedEventHandler(ByVal sender As Object, ByVal e As doGetCatsDataLimitCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -323,6 +359,10 @@ Public Class doGetCatsDataLimitCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetCountriesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetCountriesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -344,6 +384,10 @@ Public Class doGetCountriesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetDealsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetDealsCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -369,6 +413,10 @@ Public Class doGetDealsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetFavouriteCategoriesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetFavouriteCategoriesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -392,6 +440,10 @@ Public Class doGetFavouriteCategoriesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetFavouriteSellersCompletedEventHandler(ByVal sender As Object, ByVal e As doGetFavouriteSellersCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -413,6 +465,10 @@ Public Class doGetFavouriteSellersCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetFeedbackCompletedEventHandler(ByVal sender As Object, ByVal e As doGetFeedbackCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -451,6 +507,10 @@ Public Class doGetFeedbackCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetFilledPostBuyFormsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetFilledPostBuyFormsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -476,6 +536,10 @@ Public Class doGetFilledPostBuyFormsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetItemFieldsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetItemFieldsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -497,6 +561,10 @@ Public Class doGetItemFieldsCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetItemTemplatesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetItemTemplatesCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -523,6 +591,10 @@ Public Class doGetItemTemplatesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetItemsImagesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetItemsImagesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -544,6 +616,10 @@ Public Class doGetItemsImagesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetItemsInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetItemsInfoCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -590,6 +666,10 @@ Public Class doGetItemsInfoCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMessageToBuyerCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMessageToBuyerCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -614,6 +694,10 @@ Public Class doGetMessageToBuyerCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyAddressesCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyAddressesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -635,6 +719,10 @@ Public Class doGetMyAddressesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyBidItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyBidItemsCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -674,6 +762,10 @@ Public Class doGetMyBidItemsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyCurrentShipmentPriceTypeCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyCurrentShipmentPriceTypeCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -695,6 +787,10 @@ Public Class doGetMyCurrentShipmentPriceTypeCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyDataCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyDataCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -783,6 +879,10 @@ Public Class doGetMyDataCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyFutureItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyFutureItemsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -819,6 +919,10 @@ Public Class doGetMyFutureItemsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyIncomingPaymentsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyIncomingPaymentsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -842,6 +946,10 @@ Public Class doGetMyIncomingPaymentsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyIncomingPaymentsRefundsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyIncomingPaymentsRefundsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -863,6 +971,10 @@ Public Class doGetMyIncomingPaymentsRefundsCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyNotSoldItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyNotSoldItemsCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -901,6 +1013,10 @@ Public Class doGetMyNotSoldItemsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyNotWonItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyNotWonItemsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -937,6 +1053,10 @@ Public Class doGetMyNotWonItemsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyPaymentsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyPaymentsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -958,6 +1078,10 @@ Public Class doGetMyPaymentsCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyPaymentsInfoCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyPaymentsInfoCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -984,6 +1108,10 @@ Public Class doGetMyPaymentsInfoCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyPaymentsRefundsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyPaymentsRefundsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1007,6 +1135,10 @@ Public Class doGetMyPaymentsRefundsCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMyPayoutsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMyPayoutsCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1028,6 +1160,10 @@ Public Class doGetMyPayoutsCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMySellItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMySellItemsCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -1064,6 +1200,10 @@ Public Class doGetMySellItemsCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMySellRatingCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMySellRatingCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
@@ -1119,6 +1259,10 @@ Public Class doGetMySellRatingCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+Public Delegate Sub doGetMySoldItemsCompletedEventHandler(ByVal sender As Object, ByVal e As doGetMySoldItemsCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _

@@ -116,7 +116,7 @@ Public Class Form1
         DGV_Par_Dodatkowe.Add(New String() {"Pole SGT suma", "tw_Pole4"})
         DGV_Par_Dodatkowe.Add(New String() {"Pole SGT opłat", "tw_Pole5"})
         DGV_Par_Dodatkowe.Add(New String() {"Pole SGT prowizji", "tw_Pole6"})
-        DGV_Par_Dodatkowe.Add(New Object() {"Ile pobierać ostatnich dni (max.60)", 99})
+        DGV_Par_Dodatkowe.Add(New Object() {"Ile pobierać ostatnich dni (max.60)", 60})
         DGV_Par_Dodatkowe.Add(New String() {"Nazwa pola Prowizji Sello", "au_Fee"})
         DGV_Par_Dodatkowe.Add(New String() {"Nazwa pola Opłat Sello", "au_Commission"})
 
