@@ -24,8 +24,16 @@ Module Okno
         Konfiguracja_Gotowa = True
     End Sub
 
+    ''' <summary>
+    ''' Under the test host there is no entry program, so the product name that JK_Rejestry
+    ''' keys on is its own library's.
+    ''' </summary>
     Public Sub Wyczysc_Rejestr()
-        Registry.CurrentUser.DeleteSubKeyTree("Software\" & Application.ProductName, False)
+        Using Klucz As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\" & GetType(JK_Rejestry).Assembly.GetName.Name)
+            For Each Nazwa As String In Klucz.GetValueNames
+                Klucz.DeleteValue(Nazwa)
+            Next
+        End Using
     End Sub
 
     Public Function Otworz() As Form1
