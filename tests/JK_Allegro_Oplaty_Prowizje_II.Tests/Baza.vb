@@ -9,6 +9,7 @@ Module Baza
 
     ''' <summary>Runs one statement on "Sello" or "SubiektGT"; @p0, @p1 … take the values.</summary>
     Public Function Wykonaj(ByVal Nazwa As String, ByVal Sql As String, ByVal ParamArray Wartosci() As Object) As Object
+        Ustaw_Konfiguracje()
         Dim Ustawienie As ConnectionStringSettings = ConfigurationManager.ConnectionStrings(Nazwa)
         Using Polaczenie As DbConnection = DbProviderFactories.GetFactory(Ustawienie.ProviderName).CreateConnection
             Polaczenie.ConnectionString = Ustawienie.ConnectionString
@@ -47,6 +48,7 @@ Module Baza
     ''' <summary>Starts the WebAPI stand-in once, on the address in app.config, with the tests' data.</summary>
     Public Sub Uruchom_WebApi()
         If WebApi IsNot Nothing Then Exit Sub
+        Ustaw_Konfiguracje()
         Dim Adres As String = New pl.allegro.webapi.AllegroWebApiService().Url
         Dim Plik As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "webapi.xml")
         WebApi = New Thread(Sub() AllegroWebApi.Program.Main({Plik, Adres})) With {.IsBackground = True}

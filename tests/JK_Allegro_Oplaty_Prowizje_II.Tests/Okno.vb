@@ -14,7 +14,7 @@ Module Okno
     ''' place, which reads the entry program's file: under the test host that is not this
     ''' project's app.config. The test's own configuration is put back once after that.
     ''' </summary>
-    Private Sub Ustaw_Konfiguracje()
+    Public Sub Ustaw_Konfiguracje()
         If Konfiguracja_Gotowa Then Exit Sub
         Dim Pole As FieldInfo = GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
         ConfigurationManager.GetSection("connectionStrings")
