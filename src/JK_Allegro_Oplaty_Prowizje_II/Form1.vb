@@ -292,10 +292,11 @@ Public Class Form1
         End If
 
         TSL_Status.Text = "Status " & IIf(CheckBox1.Checked, " - oczekiwanie na import ", " - oczekiwanie na import wstrzymane")
-        Timer1.Enabled = True
-        Timer2.Enabled = True
+        Timer1.Enabled = CheckBox1.Checked
+        Timer2.Enabled = CheckBox1.Checked
+        __czas = NumericUpDown1.Value
         TableLayoutPanel1.Enabled = True
-        Label_kolejne.Visible = True
+        Label_kolejne.Visible = CheckBox1.Checked
 
     End Sub
 

@@ -41,6 +41,16 @@ Module Baza
         Wykonaj("Sello", "INSERT INTO au__Auction (au_Number, au_RegId, au_ProductId, au_State, au_EndDate, au_Fee, au_Commission) VALUES (@p0, @p1, @p2, 4, localtimestamp - @p3 * interval '1 day', @p4, @p5)", Numer, Rejestracja, Produkt, Dni_Temu, Prowizja, Oplata)
     End Sub
 
+    ''' <summary>A Subiekt GT product and its Sello item with the same external id.</summary>
+    Public Sub Dodaj_Towar(ByVal Id As Integer, ByVal Rodzaj As Integer)
+        Wykonaj("SubiektGT", "INSERT INTO tw__towar (tw_Id, tw_Symbol, tw_Rodzaj) VALUES (@p0, @p1, @p2)", Id, "T" & Id, Rodzaj)
+        Wykonaj("Sello", "INSERT INTO it__Item VALUES (@p0, @p0)", Id)
+    End Sub
+
+    Public Function Pola_Towaru(ByVal Id As Integer) As String
+        Return Wykonaj("SubiektGT", "SELECT concat_ws('|', tw_Pole4, tw_Pole5, tw_Pole6) FROM tw__towar WHERE tw_Id = @p0", Id)
+    End Function
+
     Public Function Pole_Aukcji(ByVal Numer As Long, ByVal Pole As String) As Decimal
         Return Wykonaj("Sello", "SELECT " & Pole & " FROM au__Auction WHERE au_Number = @p0", Numer)
     End Function
