@@ -59,7 +59,7 @@ Module Baza
     Public Sub Uruchom_WebApi()
         If WebApi IsNot Nothing Then Exit Sub
         Ustaw_Konfiguracje()
-        Dim Adres As String = New pl.allegro.webapi.AllegroWebApiService().Url
+        Dim Adres As String = pl.allegro.webapi.My.MySettings.Default.JK_Allegro_Oplaty_Prowizje_II_pl_allegro_webapi_AllegroWebApiService
         Dim Plik As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "webapi.xml")
         WebApi = New Thread(Sub() AllegroWebApi.Program.Main({Plik, Adres})) With {.IsBackground = True}
         WebApi.Start()
