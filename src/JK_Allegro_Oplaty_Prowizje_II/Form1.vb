@@ -188,7 +188,7 @@ Public Class Form1
                         If (JK_Rejestry.Rejestr_Odczytaj("Login" & 1 & " Allegro").ToString.Trim <> "" And JK_Rejestry.Rejestr_Odczytaj("Login" & 1 & " Allegro").ToString.ToUpper <> "XXX" And JK_Rejestry.Rejestr_Odczytaj("Login" & 1 & " Allegro") <> "tu wpisz swój login") Then
                             ' Login must come before the fetch, because Pobierz_Dane reads the
                             ' sessionHandle field that Zaloguj_Allegro sets. If the login fails,
-                            ' the field keeps the handle from the previous account.
+                            ' the field is cleared and the fetch is skipped.
                             Zaloguj_Allegro(JK_Rejestry.Rejestr_Odczytaj("Login" & 1 & " Allegro").ToString.Trim, JK_Rejestry.Rejestr_Odczytaj("Hasło" & 1 & " Allegro").ToString.Trim)
                             Pobierz_Dane(JK_Rejestry.Rejestr_Odczytaj("Login" & 1 & " Allegro").ToString.Trim)
                         End If
@@ -350,6 +350,8 @@ Public Class Form1
     Private Sub Pobierz_Dane(ByVal _UserLogin As String)
         Dim accountStructTable() As pl.allegro.webapi.ItemBilling
         Dim a As Object
+        ' No session after a failed login: nothing is fetched under another account's handle.
+        If sessionHandle Is Nothing Then Exit Sub
 
         TSL_Status.Text = "Status - import danych z konta " & _UserLogin & " ..."
         TS_Lewy.Refresh()
@@ -414,11 +416,12 @@ Public Class Form1
             ' ver_key from this call is passed to doLogin below, so this query has to run first.
             result2 = service.doQuerySysStatus(4, countryCode, webapiKey, ver_key)
 
-            ' On failure sessionHandle keeps its previous value.
+            ' On failure sessionHandle is cleared in the Catch below.
             sessionHandle = service.doLogin(_UserLogin, _UserPass, countryCode, webapiKey, ver_key, _version, _serverTime)
 
 
         Catch ex As Exception
+            sessionHandle = Nothing
             If Not Form_Status.Visible Then
                 Form_Status = New Form_Status
                 Form_Status.Show()
