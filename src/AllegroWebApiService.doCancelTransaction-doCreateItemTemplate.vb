@@ -39,7 +39,7 @@ Partial Public Class AllegroWebApiService
     ''' parameters can be renamed freely.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#docanceltransaction", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doCancelTransaction(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("transaction-id")> ByVal transactionid As Long) As <System.Xml.Serialization.SoapElementAttribute("cancellation-result")> Integer
+    Public Function doCancelTransaction(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("transaction-id")> ByVal transactionid As Long) As <System.Xml.Serialization.SoapElementAttribute("cancellation-result")> Integer
         ' The array must list the arguments in declaration order. Each value is matched by
         ' position to the parameter with the same index.
         Dim results() As Object = Me.Invoke("doCancelTransaction", New Object() {sessionid, transactionid})
@@ -88,7 +88,7 @@ Partial Public Class AllegroWebApiService
     ''' The changed item comes back as the return value; this method has no ByRef outputs.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#dochangeitemfields", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doChangeItemFields(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByVal itemid As Long, <System.Xml.Serialization.SoapElementAttribute("fields-to-modify")> ByVal fieldstomodify() As FieldsValue, <System.Xml.Serialization.SoapElementAttribute("fields-to-remove")> ByVal fieldstoremove() As Integer, <System.Xml.Serialization.SoapElementAttribute("preview-only")> ByVal previewonly As Integer) As <System.Xml.Serialization.SoapElementAttribute("changed-item")> ChangedItemStruct
+    Public Function doChangeItemFields(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByVal itemid As Long, <System.Xml.Serialization.SoapElementAttribute("fields-to-modify")> ByVal fieldstomodify() As FieldsValue, <System.Xml.Serialization.SoapElementAttribute("fields-to-remove")> ByVal fieldstoremove() As Integer, <System.Xml.Serialization.SoapElementAttribute("preview-only")> ByVal previewonly As Integer) As <System.Xml.Serialization.SoapElementAttribute("changed-item")> ChangedItemStruct
         ' fieldstomodify and fieldstoremove go on the wire as arrays in this order, followed
         ' by previewonly.
         Dim results() As Object = Me.Invoke("doChangeItemFields", New Object() {sessionid, itemid, fieldstomodify, fieldstoremove, previewonly})
@@ -118,7 +118,7 @@ Partial Public Class AllegroWebApiService
     ''' as Single, so 19.99 is held as about 19.9899998.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#dochangepriceitem", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doChangePriceItem(<System.Xml.Serialization.SoapElementAttribute("session-handle")> ByVal sessionhandle As String, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByRef itemid As Long, <System.Xml.Serialization.SoapElementAttribute("new-starting-price")> ByVal newstartingprice As Single, <System.Xml.Serialization.SoapElementAttribute("new-reserve-price")> ByVal newreserveprice As Single, <System.Xml.Serialization.SoapElementAttribute("new-buy-now-price")> ByVal newbuynowprice As Single) As <System.Xml.Serialization.SoapElementAttribute("item-info")> String
+    Public Function doChangePriceItem(<System.Xml.Serialization.SoapElementAttribute("session-handle")> ByVal sessionhandle As String, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByRef itemid As Long, <System.Xml.Serialization.SoapElementAttribute("new-starting-price")> ByVal newstartingprice As Single, <System.Xml.Serialization.SoapElementAttribute("new-reserve-price")> ByVal newreserveprice As Single, <System.Xml.Serialization.SoapElementAttribute("new-buy-now-price")> ByVal newbuynowprice As Single) As <System.Xml.Serialization.SoapElementAttribute("item-info")> String
         ' itemid is sent here before it is overwritten below.
         Dim results() As Object = Me.Invoke("doChangePriceItem", New Object() {sessionhandle, itemid, newstartingprice, newreserveprice, newbuynowprice})
         ' Index 1 is the first ByRef parameter, itemid.
@@ -153,7 +153,7 @@ Partial Public Class AllegroWebApiService
     ''' array below, so whatever the caller passes in is ignored and overwritten.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#dochangequantityitem", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doChangeQuantityItem(<System.Xml.Serialization.SoapElementAttribute("session-handle")> ByVal sessionhandle As String, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByRef itemid As Long, <System.Xml.Serialization.SoapElementAttribute("new-item-quantity")> ByVal newitemquantity As Integer, <System.Xml.Serialization.SoapElementAttribute("item-quantity-left")> ByRef itemquantityleft As Integer, <System.Xml.Serialization.SoapElementAttribute("item-quantity-sold")> ByRef itemquantitysold As Integer) As <System.Xml.Serialization.SoapElementAttribute("item-info")> String
+    Public Function doChangeQuantityItem(<System.Xml.Serialization.SoapElementAttribute("session-handle")> ByVal sessionhandle As String, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByRef itemid As Long, <System.Xml.Serialization.SoapElementAttribute("new-item-quantity")> ByVal newitemquantity As Integer, <System.Xml.Serialization.SoapElementAttribute("item-quantity-left")> ByRef itemquantityleft As Integer, <System.Xml.Serialization.SoapElementAttribute("item-quantity-sold")> ByRef itemquantitysold As Integer) As <System.Xml.Serialization.SoapElementAttribute("item-info")> String
         ' Only three values are sent. The two quantity outputs are absent from the request.
         Dim results() As Object = Me.Invoke("doChangeQuantityItem", New Object() {sessionhandle, itemid, newitemquantity})
         itemid = CType(results(1),Long)
@@ -190,7 +190,7 @@ Partial Public Class AllegroWebApiService
     ''' This call takes a webapikey rather than a session; userid and itemid are sent as Long.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#docheckexternalkey", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doCheckExternalKey(<System.Xml.Serialization.SoapElementAttribute("webapi-key")> ByVal webapikey As String, <System.Xml.Serialization.SoapElementAttribute("user-id")> ByVal userid As Long, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByVal itemid As Long, <System.Xml.Serialization.SoapElementAttribute("hash-key")> ByVal hashkey As String) As <System.Xml.Serialization.SoapElementAttribute("result")> Integer
+    Public Function doCheckExternalKey(<System.Xml.Serialization.SoapElementAttribute("webapi-key")> ByVal webapikey As String, <System.Xml.Serialization.SoapElementAttribute("user-id")> ByVal userid As Long, <System.Xml.Serialization.SoapElementAttribute("item-id")> ByVal itemid As Long, <System.Xml.Serialization.SoapElementAttribute("hash-key")> ByVal hashkey As String) As <System.Xml.Serialization.SoapElementAttribute("result")> Integer
         Dim results() As Object = Me.Invoke("doCheckExternalKey", New Object() {webapikey, userid, itemid, hashkey})
         Return CType(results(0),Integer)
     End Function
@@ -218,7 +218,7 @@ Partial Public Class AllegroWebApiService
     ''' instead of an error code.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#docheckitemdescription", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doCheckItemDescription(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("description-content")> ByVal descriptioncontent As String) As <System.Xml.Serialization.SoapElementAttribute("item-description")> ItemDescriptionStruct
+    Public Function doCheckItemDescription(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("description-content")> ByVal descriptioncontent As String) As <System.Xml.Serialization.SoapElementAttribute("item-description")> ItemDescriptionStruct
         Dim results() As Object = Me.Invoke("doCheckItemDescription", New Object() {sessionid, descriptioncontent})
         Return CType(results(0),ItemDescriptionStruct)
     End Function
@@ -246,7 +246,7 @@ Partial Public Class AllegroWebApiService
     ''' parameter name. Renaming this parameter changes the request.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#dochecknewauctionext", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doCheckNewAuctionExt(<System.Xml.Serialization.SoapElementAttribute("session-handle")> ByVal sessionhandle As String, ByVal fields() As FieldsValue, <System.Xml.Serialization.SoapElementAttribute("item-price-desc")> ByRef itempricedesc As String, <System.Xml.Serialization.SoapElementAttribute("item-is-allegro-standard")> ByRef itemisallegrostandard As Integer) As <System.Xml.Serialization.SoapElementAttribute("item-price")> String
+    Public Function doCheckNewAuctionExt(<System.Xml.Serialization.SoapElementAttribute("session-handle")> ByVal sessionhandle As String, ByVal fields() As FieldsValue, <System.Xml.Serialization.SoapElementAttribute("item-price-desc")> ByRef itempricedesc As String, <System.Xml.Serialization.SoapElementAttribute("item-is-allegro-standard")> ByRef itemisallegrostandard As Integer) As <System.Xml.Serialization.SoapElementAttribute("item-price")> String
         ' Only the session handle and fields are sent. itempricedesc and itemisallegrostandard
         ' are outputs only, and their incoming values are ignored.
         Dim results() As Object = Me.Invoke("doCheckNewAuctionExt", New Object() {sessionhandle, fields})
@@ -280,7 +280,7 @@ Partial Public Class AllegroWebApiService
     ''' return value.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("#docreateitemtemplate", RequestNamespace:="urn:AllegroWebApi", ResponseNamespace:="urn:AllegroWebApi")>  _
-    Function doCreateItemTemplate(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("item-template-name")> ByVal itemtemplatename As String, <System.Xml.Serialization.SoapElementAttribute("item-template-fields")> ByVal itemtemplatefields() As FieldsValue) As <System.Xml.Serialization.SoapElementAttribute("created-item-template")> CreatedItemTemplateStruct
+    Public Function doCreateItemTemplate(<System.Xml.Serialization.SoapElementAttribute("session-id")> ByVal sessionid As String, <System.Xml.Serialization.SoapElementAttribute("item-template-name")> ByVal itemtemplatename As String, <System.Xml.Serialization.SoapElementAttribute("item-template-fields")> ByVal itemtemplatefields() As FieldsValue) As <System.Xml.Serialization.SoapElementAttribute("created-item-template")> CreatedItemTemplateStruct
         Dim results() As Object = Me.Invoke("doCreateItemTemplate", New Object() {sessionid, itemtemplatename, itemtemplatefields})
         Return CType(results(0),CreatedItemTemplateStruct)
     End Function
