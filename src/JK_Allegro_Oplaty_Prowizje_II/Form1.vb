@@ -233,13 +233,13 @@ Public Class Form1
                 Dim Zap As DataTable = Module_JK_Tabele.Tabela_Select("*", "tw__towar", "tw_rodzaj=1", , True)
                 Dim Pole_Sell As String = "sum(" & JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Opłat Sello").ToString.Trim & ") as " & JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Opłat Sello").ToString.Trim & " , " & "sum(" & JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Prowizji Sello").ToString.Trim & ") as " & JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Prowizji Sello").ToString.Trim
                 Dim licznik As Integer = 0
-                Dim Wynik As String
-                Dim Wynik2 As String
-                Dim Wynik3 As String
+                Dim Pole_SGT_Suma As String
+                Dim Pole_SGT_Oplat As String
+                Dim Pole_SGT_Prowizji As String
                 Me.Refresh()
-                Wynik = JK_Rejestry.Rejestr_Odczytaj("Pole SGT suma")
-                Wynik2 = JK_Rejestry.Rejestr_Odczytaj("Pole SGT opłat")
-                Wynik3 = JK_Rejestry.Rejestr_Odczytaj("Pole SGT prowizji")
+                Pole_SGT_Suma = JK_Rejestry.Rejestr_Odczytaj("Pole SGT suma")
+                Pole_SGT_Oplat = JK_Rejestry.Rejestr_Odczytaj("Pole SGT opłat")
+                Pole_SGT_Prowizji = JK_Rejestry.Rejestr_Odczytaj("Pole SGT prowizji")
 
                 For Each tw As DataRow In Zap.Rows
                     licznik += 1
@@ -268,7 +268,7 @@ Public Class Form1
                         ' Amounts are divided by 1.23 to remove 23% VAT and rounded to 2 places:
                         ' 12.30 gross becomes 10.00. Commas are replaced with dots so the number
                         ' stays a valid SQL literal under a culture that uses a decimal comma.
-                        Module_JK_Tabele.Tabela_WykonajPolecenie("UPDATE  tw__towar  SET  " & Wynik & " = " & Replace(Math.Round(Pole4 / 1.23, 2), ",", ".") & ",  " & Wynik2 & " = " & Replace(Math.Round(Wartosc / 1.23, 2), ",", ".") & ",  " & Wynik3 & " = " & Replace(Math.Round(Wartosc2 / 1.23, 2), ",", ".") & " where tw_id = " & tw("TW_ID"), True)
+                        Module_JK_Tabele.Tabela_WykonajPolecenie("UPDATE  tw__towar  SET  " & Pole_SGT_Suma & " = " & Replace(Math.Round(Pole4 / 1.23, 2), ",", ".") & ",  " & Pole_SGT_Oplat & " = " & Replace(Math.Round(Wartosc / 1.23, 2), ",", ".") & ",  " & Pole_SGT_Prowizji & " = " & Replace(Math.Round(Wartosc2 / 1.23, 2), ",", ".") & " where tw_id = " & tw("TW_ID"), True)
 
                         TSL_Status.Text = "Status - import opłat SELLO -> SGT  towaru " & tw("tw_symbol") & " (" & licznik & " z " & Zap.Rows.Count & ")"
                         TS_Lewy.Refresh()
@@ -278,7 +278,7 @@ Public Class Form1
                     Else
                         ' Products with no matching auctions are set to 0.00, so totals from an
                         ' earlier run don't remain.
-                        Module_JK_Tabele.Tabela_WykonajPolecenie("UPDATE  tw__towar  SET  " & Wynik & " = '0.00', " & Wynik2 & " = '0.00', " & Wynik3 & " = '0.00'  where tw_id = " & tw("TW_ID"), True)
+                        Module_JK_Tabele.Tabela_WykonajPolecenie("UPDATE  tw__towar  SET  " & Pole_SGT_Suma & " = '0.00', " & Pole_SGT_Oplat & " = '0.00', " & Pole_SGT_Prowizji & " = '0.00'  where tw_id = " & tw("TW_ID"), True)
 
                         TSL_Status.Text = "Status - zerowanie opłat SELLO -> SGT  towaru " & tw("tw_symbol") & " (" & licznik & " z " & Zap.Rows.Count & ")"
                         TS_Lewy.Refresh()
@@ -348,8 +348,8 @@ Public Class Form1
     End Sub
 
     Private Sub Pobierz_Dane(ByVal _UserLogin As String)
-        Dim accountStructTable() As pl.allegro.webapi.ItemBilling
-        Dim a As Object
+        Dim endingFees() As pl.allegro.webapi.ItemBilling
+        Dim entryFees As Object
         ' No session after a failed login: nothing is fetched under another account's handle.
         If sessionHandle Is Nothing Then Exit Sub
 
@@ -375,16 +375,16 @@ Public Class Form1
                 TS_Lewy.Refresh()
                 Me.Refresh()
 
-                a = service.doMyBillingItem(sessionHandle, _nr_aukcji, "S", accountStructTable)
+                entryFees = service.doMyBillingItem(sessionHandle, _nr_aukcji, "S", endingFees)
                 Dim Tekst As String = ""
 
                 ' Comma becomes dot, the minus sign is dropped so amounts are stored positive, and
                 ' quotes are doubled: "-1,50" is written as '1.50'.
-                If CheckBox2.Checked Then Tekst &= JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Opłat Sello").ToString.Trim & " ='" & Replace(Replace(Replace(accountStructTable(0).bivalue, ",", "."), "-", ""), "'", "''") & "'"
+                If CheckBox2.Checked Then Tekst &= JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Opłat Sello").ToString.Trim & " ='" & Replace(Replace(Replace(endingFees(0).bivalue, ",", "."), "-", ""), "'", "''") & "'"
                 ' The comma separator is added only after an earlier assignment. The caller runs
                 ' this only when CheckBox2 or CheckBox3 is checked, so the SET list is never
                 ' empty.
-                If CheckBox3.Checked Then Tekst &= IIf(Tekst = "", "", " , ") & JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Prowizji Sello").ToString.Trim & " ='" & Replace(Replace(Replace(a(0).bivalue, ",", "."), "-", ""), "'", "''") & "'"
+                If CheckBox3.Checked Then Tekst &= IIf(Tekst = "", "", " , ") & JK_Rejestry.Rejestr_Odczytaj("Nazwa pola Prowizji Sello").ToString.Trim & " ='" & Replace(Replace(Replace(entryFees(0).bivalue, ",", "."), "-", ""), "'", "''") & "'"
                 Module_JK_Tabele.Tabela_WykonajPolecenie("UPDATE  au__Auction  SET  " & Tekst & " where au_Number = " & _nr_aukcji)
             Catch ex As Exception
                 ' The window is created again only when it is not showing, so errors from one run
@@ -410,11 +410,10 @@ Public Class Form1
         Dim _version As Long = 0
         Dim _serverTime As Long = 0
         Dim countryCode As Long = 1
-        Dim result2 As Object
         Dim ver_key As Long
         Try
             ' ver_key from this call is passed to doLogin below, so this query has to run first.
-            result2 = service.doQuerySysStatus(4, countryCode, webapiKey, ver_key)
+            service.doQuerySysStatus(4, countryCode, webapiKey, ver_key)
 
             ' On failure sessionHandle is cleared in the Catch below.
             sessionHandle = service.doLogin(_UserLogin, _UserPass, countryCode, webapiKey, ver_key, _version, _serverTime)
