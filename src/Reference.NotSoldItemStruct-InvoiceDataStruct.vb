@@ -1,6 +1,6 @@
 Imports System.Xml.Serialization
 
-#Region " N o t S o l d I t e m S t r u c t "
+#Region "NotSoldItemStruct"
 
 ''' <summary>
 ''' Carrier for one unsold listing in SOAP-encoded messages. XmlSerializer builds it through the
@@ -247,7 +247,7 @@ End Class
 
 #End Region
 
-#Region " N o t S o l d F i l t e r O p t i o n s S t r u c t "
+#Region "NotSoldFilterOptionsStruct"
 
 ''' <summary>
 ''' Request-side filter for unsold listings. The Integer filters have no unset state: one that
@@ -310,7 +310,7 @@ End Class
 
 #End Region
 
-#Region "  U s e r I n c o m i n g P a y m e n t R e f u n d s S t r u c t   "
+#Region "UserIncomingPaymentRefundsStruct"
 
 ''' <summary>
 ''' One refund of an incoming payment. Its fields default to 0 or Nothing when the matching
@@ -403,7 +403,7 @@ End Class
 
 #End Region
 
-#Region "  P a y m e n t D e t a i l s S t r u c t  "
+#Region "PaymentDetailsStruct"
 
 ''' <summary>
 ''' One line of a payment's breakdown. UserIncomingPaymentStruct holds an array of these under
@@ -456,7 +456,7 @@ End Class
 
 #End Region
 
-#Region " U s e r I n c o m i n g P a y m e n t S t r u c t "
+#Region "UserIncomingPaymentStruct"
 
 ''' <summary>
 ''' One incoming payment as reported by the service. Amounts are Single, ids are Long except the
@@ -648,7 +648,7 @@ End Class
 
 #End Region
 
-#Region "  F u t u r e  I t e m S t r u c t  "
+#Region "FutureItemStruct"
 
 ''' <summary>
 ''' Upcoming listing. It uses the same element names as NotSoldItemStruct, minus end time and
@@ -817,7 +817,7 @@ End Class
 
 #End Region
 
-#Region " F u t u r e  F i l t e r O p t i o n s S t r u c t "
+#Region "FutureFilterOptionsStruct"
 
 ''' <summary>
 ''' Shares the filter-format element name with NotSoldFilterOptionsStruct but is a separate
@@ -842,7 +842,7 @@ End Class
 
 #End Region
 
-#Region " R e l a t e d P e r s o n s S t r u c t "
+#Region "RelatedPersonsStruct"
 
 ''' <summary>
 ''' Both names stay Nothing when the response omits them. Nothing here checks or trims them.
@@ -877,7 +877,7 @@ End Class
 
 #End Region
 
-#Region " A l c o h o l D a t a S t r u c t "
+#Region "AlcoholDataStruct"
 
 ''' <summary>
 ''' Alcohol permit data. Opening and expiration dates are String and are not parsed here. Parse
@@ -1032,7 +1032,7 @@ End Class
 
 #End Region
 
-#Region " P h a r m a c y D a t a S t r u c t "
+#Region "PharmacyDataStruct"
 
 ''' <summary>
 ''' Pharmacy permit data. It has the same layout as AlcoholDataStruct plus a pharmacist name,
@@ -1183,7 +1183,7 @@ End Class
 
 #End Region
 
-#Region " C o m p a n y E x t r a D a t a S t r u c t "
+#Region "CompanyExtraDataStruct"
 
 ''' <summary>
 ''' Company identifiers are kept as text, so leading zeros and any separators survive.
@@ -1252,7 +1252,7 @@ End Class
 
 #End Region
 
-#Region " I n v o i c e D a t a S t r u c t "
+#Region "InvoiceDataStruct"
 
 ''' <summary>
 ''' InvoiceDataStruct and CompanyExtraDataStruct both map company-nip but are unrelated types. A
